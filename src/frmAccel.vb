@@ -1,0 +1,86 @@
+Public Class frmAccel
+
+    Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
+        txtInput.Text = txtInput.Text & "1"
+    End Sub
+
+    Private Sub btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.Click
+        txtInput.Text = txtInput.Text & "2"
+    End Sub
+
+    Private Sub btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3.Click
+        txtInput.Text = txtInput.Text & "3"
+    End Sub
+
+    Private Sub btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn4.Click
+        txtInput.Text = txtInput.Text & "4"
+    End Sub
+
+    Private Sub btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5.Click
+        txtInput.Text = txtInput.Text & "5"
+    End Sub
+
+    Private Sub btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn6.Click
+        txtInput.Text = txtInput.Text & "6"
+    End Sub
+
+    Private Sub btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn7.Click
+        txtInput.Text = txtInput.Text & "7"
+    End Sub
+
+    Private Sub btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn8.Click
+        txtInput.Text = txtInput.Text & "8"
+    End Sub
+
+    Private Sub btn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn9.Click
+        txtInput.Text = txtInput.Text & "9"
+    End Sub
+
+    Private Sub btn0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn0.Click
+        txtInput.Text = txtInput.Text & "0"
+    End Sub
+
+    Private Sub btnDecimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecimal.Click
+        txtInput.Text = txtInput.Text & "."
+    End Sub
+
+    Private Sub btnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnC.Click
+        txtInput.Text = ""
+        cbxOrigUnit.Text = ""
+        txtResult.Text = ""
+    End Sub
+
+    Private Sub btnBack_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+        txtInput.Text = ""
+        cbxOrigUnit.Text = ""
+        Me.Close()
+    End Sub
+
+    Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
+        If IsNumeric(txtInput.Text) Then
+            Dim DecimalArg As Decimal
+            DecimalArg = CDec(txtInput.Text)
+
+            Dim ret As Decimal
+
+            Select Case (cbxOrigUnit.Text)
+                Case "Metres/s2  >  Feet/s2"
+                    ret = DecimalArg * 3.2808
+                Case "Feet/s2  >  Metres/s2"
+                    ret = DecimalArg * 0.3048
+                Case "G-Force  >  Metres/s2"
+                    ret = DecimalArg * 9.80665
+                Case "Metres/s2  >  G-Force"
+                    ret = DecimalArg * 0.10197
+            End Select
+            txtResult.Text = ret
+        Else
+            MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+        End If
+    End Sub
+
+    Private Sub Transfer() Handles itemTransfer.Click
+        txtInput.Text = txtResult.Text
+    End Sub
+
+End Class
