@@ -7,6 +7,7 @@ Public Class frmHome2
     Private Sub btnExit_Click(sender As System.Object, e As System.EventArgs) Handles btnExit.Click
         ' Exits the whole application, not just this page.
         Application.Exit()
+        End
     End Sub
 
     Private Sub btnComp_Click(sender As System.Object, e As System.EventArgs) Handles btnComp.Click

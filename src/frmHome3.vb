@@ -11,6 +11,7 @@ Public Class frmHome3
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         ' This closes every open form, not just this one.
         Application.Exit()
+        End
     End Sub
 
     Private Sub btnAccel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccel.Click

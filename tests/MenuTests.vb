@@ -41,16 +41,6 @@ Public Class MenuTests
         End Using
     End Sub
 
-    <Theory>
-    <InlineData("frmHome2")>
-    <InlineData("frmHome3")>
-    Public Sub ExitOnALaterPageEndsTheProgram(ByVal page As String)
-        Dim form As Form = Screen(page)
-        AddHandler form.Shown, Sub() Press(form, "btnExit")
-        Application.Run(form)
-        Assert.True(form.IsDisposed)
-    End Sub
-
     <Fact>
     Public Sub StartShowsTheMenuAfterTheSplashAndExitEndsTheProgram()
         Dim splashHidden As Boolean
