@@ -58,22 +58,29 @@ Public Class frmAccel
 
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
         If IsNumeric(txtInput.Text) Then
-            Dim DecimalArg As Decimal
-            DecimalArg = CDec(txtInput.Text)
+            Try
+                Dim DecimalArg As Decimal
+                DecimalArg = CDec(txtInput.Text)
 
-            Dim ret As Decimal
+                Dim ret As Decimal
 
-            Select Case (cbxOrigUnit.Text)
-                Case "Metres/s2  >  Feet/s2"
-                    ret = DecimalArg * 3.2808
-                Case "Feet/s2  >  Metres/s2"
-                    ret = DecimalArg * 0.3048
-                Case "G-Force  >  Metres/s2"
-                    ret = DecimalArg * 9.80665
-                Case "Metres/s2  >  G-Force"
-                    ret = DecimalArg * 0.10197
-            End Select
-            txtResult.Text = ret
+                Select Case (cbxOrigUnit.Text)
+                    Case "Metres/s2  >  Feet/s2"
+                        ret = DecimalArg * 3.2808
+                    Case "Feet/s2  >  Metres/s2"
+                        ret = DecimalArg * 0.3048
+                    Case "G-Force  >  Metres/s2"
+                        ret = DecimalArg * 9.80665
+                    Case "Metres/s2  >  G-Force"
+                        ret = DecimalArg * 0.10197
+                    Case Else
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+                        Exit Sub
+                End Select
+                txtResult.Text = ret
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+            End Try
         Else
             MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
         End If

@@ -73,47 +73,54 @@ Public Class frmArea
         'Check is input is number
         If IsNumeric(txtInput.Text) = True Then
 
-            ' Set input as number
-            intOrig = txtInput.Text
+            Try
+                ' Set input as number
+                intOrig = txtInput.Text
 
-            ' Each case string must match a list item from the designer exactly, double spaces
-            ' included. Text that matches no case leaves intNew at its default of 0, so 0 is
-            ' shown.
-            Select Case cbxOrigUnit.Text
-                Case "Acres  >  Hectares"
-                    intNew = intOrig * 0.4047
+                ' Each case string must match a list item from the designer exactly, double spaces
+                ' included. Text that matches no case shows the error message.
+                Select Case cbxOrigUnit.Text
+                    Case "Acres  >  Hectares"
+                        intNew = intOrig * 0.4047
 
-                Case "Hectares  >  Acres"
-                    intNew = intOrig * 2.471
+                    Case "Hectares  >  Acres"
+                        intNew = intOrig * 2.471
 
-                Case "Sq/Inch  >  Sq/Cm"
-                    intNew = intOrig * 6.4516
+                    Case "Sq/Inch  >  Sq/Cm"
+                        intNew = intOrig * 6.4516
 
-                Case "Sq/Cm  >  Sq/Inch"
-                    intNew = intOrig * 0.155
+                    Case "Sq/Cm  >  Sq/Inch"
+                        intNew = intOrig * 0.155
 
-                Case "Sq/Feet  >  Sq/Metres"
-                    intNew = intOrig * 0.0929
+                    Case "Sq/Feet  >  Sq/Metres"
+                        intNew = intOrig * 0.0929
 
-                Case "Sq/Metres  >  Sq/Feet"
-                    intNew = intOrig * 10.76391
+                    Case "Sq/Metres  >  Sq/Feet"
+                        intNew = intOrig * 10.76391
 
-                Case "Sq/Metres  >  Sq/Cm"
-                    intNew = intOrig * 10000
+                    Case "Sq/Metres  >  Sq/Cm"
+                        intNew = intOrig * 10000
 
-                Case "Sq/Cm  >  Sq/Metres"
-                    intNew = intOrig * 0.0001
+                    Case "Sq/Cm  >  Sq/Metres"
+                        intNew = intOrig * 0.0001
 
-                Case "Sq/Ft  >  Acres"
-                    intNew = intOrig * 0.00002295684
+                    Case "Sq/Ft  >  Acres"
+                        intNew = intOrig * 0.00002295684
 
-                Case "Acres  >  Sq/Ft"
-                    ' For example, 2 acres gives 2 * 43560 = 87120 square feet.
-                    intNew = intOrig * 43560
+                    Case "Acres  >  Sq/Ft"
+                        ' For example, 2 acres gives 2 * 43560 = 87120 square feet.
+                        intNew = intOrig * 43560
 
-            End Select
+                    Case Else
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+                        Exit Sub
 
-            txtResult.Text = intNew
+                End Select
+
+                txtResult.Text = intNew
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+            End Try
 
         Else
             ' Also reached when the input box is empty, since IsNumeric of an empty string is

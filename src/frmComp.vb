@@ -109,67 +109,78 @@ Public Class frmComp
         ' Only the input is checked here. An empty input or one with two decimal points from the
         ' keypad fails this test and shows the message.
         If IsNumeric(txtInput.Text) Then
-            'parse the input text to decimal to allow for '.' signs
-            origUnit = (CDec(txtInput.Text))
+            Try
+                'parse the input text to decimal to allow for '.' signs
+                origUnit = (CDec(txtInput.Text))
 
-            'calculate and display
-            Select Case cbxOrigUnit.Text
+                'calculate and display
+                Select Case cbxOrigUnit.Text
 
-                ' Each Case string must match a combo box item exactly, including the two spaces
-                ' on each side of the ">".
-                Case "Bit  >  Byte"
-                    'if user selects - Bit > Byte from the drop-down list,
-                    'multiply the input value by (1/8) and display result
+                    ' Each Case string must match a combo box item exactly, including the two spaces
+                    ' on each side of the ">".
+                    Case "Bit  >  Byte"
+                        'if user selects - Bit > Byte from the drop-down list,
+                        'multiply the input value by (1/8) and display result
 
-                    result = origUnit * 0.125
+                        result = origUnit * 0.125
 
-                Case "Byte  >  Bit"
-                    'if user selects - Byte > Bit from the drop-down list,
-                    'multiply the input value by (8) and display result
+                    Case "Byte  >  Bit"
+                        'if user selects - Byte > Bit from the drop-down list,
+                        'multiply the input value by (8) and display result
 
-                    result = origUnit * CDec(8)
+                        result = origUnit * CDec(8)
 
-                ' The units step by 1024, not 1000: 2048 bytes gives 2 Kb.
-                Case "Byte  >  Kb"
-                    'if user selects - Byte > Kb from the drop-down list,
-                    'multiply the input value by (1/1024) and display result
+                    ' The units step by 1024, not 1000: 2048 bytes gives 2 Kb.
+                    Case "Byte  >  Kb"
+                        'if user selects - Byte > Kb from the drop-down list,
+                        'multiply the input value by (1/1024) and display result
 
-                    result = origUnit * 0.0009765625
+                        result = origUnit * 0.0009765625
 
-                Case "Kb  >  Byte"
-                    'if user selects - Kb > Byte from the drop-down list,
-                    'multiply the input value by (1024) and display result
+                    Case "Kb  >  Byte"
+                        'if user selects - Kb > Byte from the drop-down list,
+                        'multiply the input value by (1024) and display result
 
-                    result = origUnit * CDec(1024)
+                        result = origUnit * CDec(1024)
 
-                Case "Kb  >  Mb"
-                    'if user selects - Kb > Mb from the drop-down list,
-                    'multiply the input value by (1/1024) and display result
+                    Case "Kb  >  Mb"
+                        'if user selects - Kb > Mb from the drop-down list,
+                        'multiply the input value by (1/1024) and display result
 
-                    result = origUnit * 0.0009765625
+                        result = origUnit * 0.0009765625
 
-                Case "Mb  >  Kb"
-                    'if user selects - Mb > Kb from the drop-down list,
-                    'multiply the input value by (1024) and display result
+                    Case "Mb  >  Kb"
+                        'if user selects - Mb > Kb from the drop-down list,
+                        'multiply the input value by (1024) and display result
 
-                    result = origUnit * CDec(1024)
+                        result = origUnit * CDec(1024)
 
-                Case "Mb  >  Gb"
-                    'if user selects - Mb > Gb from the drop-down list,
-                    'multiply the input value by (1/1024) and display result
+                    Case "Mb  >  Gb"
+                        'if user selects - Mb > Gb from the drop-down list,
+                        'multiply the input value by (1/1024) and display result
 
-                    result = origUnit * 0.0009765625
+                        result = origUnit * 0.0009765625
 
-                Case "Gb  >  Mb"
-                    'if user selects - Gb > Mb from the drop-down list,
-                    'multiply the input value by (1024) and display result
+                    Case "Gb  >  Mb"
+                        'if user selects - Gb > Mb from the drop-down list,
+                        'multiply the input value by (1024) and display result
 
-                    result = origUnit * CDec(1024)
+                        result = origUnit * CDec(1024)
 
-            End Select
-            ' An empty or typed unit matches no Case, so result keeps its default of 0 and 0 is
-            ' shown without an error message.
-            txtResult.Text = result
+                    Case Else
+                        MsgBox("Please ensure input value is a number and" & _
+                                  " that only a unit option from the drop down" & _
+                                  " menu is selected", 64, "Error")
+                        Exit Sub
+
+                End Select
+                ' An empty or typed unit matches no Case and shows the error message instead.
+                txtResult.Text = result
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and" & _
+                          " that only a unit option from the drop down" & _
+                          " menu is selected", 64, "Error")
+            End Try
 
             Else
             'execute error message

@@ -80,41 +80,49 @@ Public Class frmCook
         ' The keypad appends digits and points unchecked, so text like "1..2" can reach here and
         ' is rejected. Without this test, the string to Decimal assignment below would throw.
         If IsNumeric(txtInput.Text) = True Then
-            'Set master subject value
-            mSvalue = txtInput.Text
+            Try
+                'Set master subject value
+                mSvalue = txtInput.Text
 
-            'Execute event based on option selected from Cook combo box
-            Select Case cbxOrigUnit.Text
+                'Execute event based on option selected from Cook combo box
+                Select Case cbxOrigUnit.Text
 
-                ' Each Case string must match its combo box item exactly, double spaces included.
-                ' If the text is empty or matches no item, mEvalue stays 0 and 0 is displayed.
-                Case "Cup (Metric)  >  Milli-Ltr"
-                    mEvalue = mSvalue * 250
+                    ' Each Case string must match its combo box item exactly, double spaces included.
+                    ' If the text is empty or matches no item, the error message is displayed.
+                    Case "Cup (Metric)  >  Milli-Ltr"
+                        mEvalue = mSvalue * 250
 
-                Case "Milli-Ltr  >  Cup (Metric)"
-                    ' 0.004 is 1/250 and undoes the step above, so 500 ml gives 2 metric cups.
-                    mEvalue = mSvalue * 0.004
+                    Case "Milli-Ltr  >  Cup (Metric)"
+                        ' 0.004 is 1/250 and undoes the step above, so 500 ml gives 2 metric cups.
+                        mEvalue = mSvalue * 0.004
 
-                Case "Cup (Metric)  >  Cup (US)"
-                    ' This factor and the one in the reverse case are reciprocals, so 2 metric
-                    ' cups give 2.1133764188 US cups.
-                    mEvalue = mSvalue * 1.0566882094
+                    Case "Cup (Metric)  >  Cup (US)"
+                        ' This factor and the one in the reverse case are reciprocals, so 2 metric
+                        ' cups give 2.1133764188 US cups.
+                        mEvalue = mSvalue * 1.0566882094
 
-                Case "Cup (US)  >  Cup (Metric)"
-                    mEvalue = mSvalue * 0.946352946
+                    Case "Cup (US)  >  Cup (Metric)"
+                        mEvalue = mSvalue * 0.946352946
 
-                Case "Tbl-Spoon  >  Tea-Spoon"
-                    mEvalue = mSvalue * 3
+                    Case "Tbl-Spoon  >  Tea-Spoon"
+                        mEvalue = mSvalue * 3
 
-                Case "Tea-Spoon  >  Tbl-Spoon"
-                    ' This only approximates 1/3, so 3 teaspoons display as 0.99999999999 rather
-                    ' than 1.
-                    mEvalue = mSvalue * 0.33333333333
+                    Case "Tea-Spoon  >  Tbl-Spoon"
+                        ' This only approximates 1/3, so 3 teaspoons display as 0.99999999999 rather
+                        ' than 1.
+                        mEvalue = mSvalue * 0.33333333333
 
-            End Select
+                    Case Else
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+                        Exit Sub
 
-            'Display result
-            txtResult.Text = mEvalue
+                End Select
+
+                'Display result
+                txtResult.Text = mEvalue
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+            End Try
         Else
             MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
         End If

@@ -75,29 +75,36 @@ Public Class frmForce
 
         If IsNumeric(txtInput.Text) Then
 
-            ' This line is reached only when IsNumeric passes, so an empty input or a second
-            ' decimal point from btnDecimal shows the message instead.
-            inputValue = txtInput.Text
+            Try
+                ' This line is reached only when IsNumeric passes, so an empty input or a second
+                ' decimal point from btnDecimal shows the message instead.
+                inputValue = txtInput.Text
 
-            ' Each Case string must match the designer's item text exactly, double spaces
-            ' included. Text that matches no case leaves outputValue at 0, so 0 is shown.
-            Select Case cbxOrigUnit.Text
-                Case "Dyne  >  Gram-Force" ' dyne  →  gram-force
-                    ' This is the inverse of 980.665; 1000 dyne gives about 1.0197 gram-force.
-                    outputValue = inputValue * 0.001019716213
-                Case "Gram-Force  >  Dyne" ' gram-force  →  dyne
-                    ' One gram-force is 1 g times 9.80665 m/s², which is 980.665 dyne; an input of
-                    ' 2 gives 1961.33.
-                    outputValue = inputValue * 980.665
-                Case "Meganewton  >  Newton" ' meganewton  →  newton
-                    ' Inputs above about 7.9E22 exceed the Decimal range once multiplied by
-                    ' 1000000.
-                    outputValue = inputValue * 1000000
-                Case "Newton  >  Meganewton" ' newton  →  meganewton
-                    outputValue = inputValue * 0.000001
-            End Select
+                ' Each Case string must match the designer's item text exactly, double spaces
+                ' included. Text that matches no case shows the error message.
+                Select Case cbxOrigUnit.Text
+                    Case "Dyne  >  Gram-Force" ' dyne  →  gram-force
+                        ' This is the inverse of 980.665; 1000 dyne gives about 1.0197 gram-force.
+                        outputValue = inputValue * 0.001019716213
+                    Case "Gram-Force  >  Dyne" ' gram-force  →  dyne
+                        ' One gram-force is 1 g times 9.80665 m/s², which is 980.665 dyne; an input of
+                        ' 2 gives 1961.33.
+                        outputValue = inputValue * 980.665
+                    Case "Meganewton  >  Newton" ' meganewton  →  newton
+                        ' Inputs above about 7.9E22 exceed the Decimal range once multiplied by
+                        ' 1000000.
+                        outputValue = inputValue * 1000000
+                    Case "Newton  >  Meganewton" ' newton  →  meganewton
+                        outputValue = inputValue * 0.000001
+                    Case Else
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+                        Exit Sub
+                End Select
 
-            txtResult.Text = CStr(outputValue)
+                txtResult.Text = CStr(outputValue)
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+            End Try
         Else
             MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
         End If

@@ -93,43 +93,53 @@ Public Class frmFrequency
 
         If IsNumeric(txtInput.Text) Then
 
-            ' The IsNumeric check above guards this implicit String to Decimal conversion.
-            A = txtInput.Text
+            Try
+                ' The IsNumeric check above guards this implicit String to Decimal conversion; a number
+                ' too large for a Decimal throws the OverflowException caught below.
+                A = txtInput.Text
 
-            ' Matches the exact item text, double spaces included; when the text matches no case,
-            ' as after clearing, Converted keeps its default of 0 and 0 is shown.
-            Select Case cbxOrigUnit.Text
+                ' Matches the exact item text, double spaces included; when the text matches no case,
+                ' as after clearing, the error message is shown instead of a result.
+                Select Case cbxOrigUnit.Text
 
-                Case "Hertz  >  K/Htz"
+                    Case "Hertz  >  K/Htz"
 
-                    ' Example: 2500 Hz gives 2.5 kHz.
-                    Converted = A * 0.001
+                        ' Example: 2500 Hz gives 2.5 kHz.
+                        Converted = A * 0.001
 
-                Case "K/Htz  >  Hertz"
+                    Case "K/Htz  >  Hertz"
 
-                    Converted = A * 1000
+                        Converted = A * 1000
 
-                Case "K/Htz  >  M/Htz"
+                    Case "K/Htz  >  M/Htz"
 
-                    Converted = A * 0.001
+                        Converted = A * 0.001
 
-                Case "M/Htz  >  K/Htz"
+                    Case "M/Htz  >  K/Htz"
 
-                    Converted = A * 1000
+                        Converted = A * 1000
 
-                Case "Hertz  >  RPM"
+                    Case "Hertz  >  RPM"
 
-                    ' Example: 50 Hz gives 2999.99999995.
-                    Converted = A * 59.999999999
+                        ' Example: 50 Hz gives 2999.99999995.
+                        Converted = A * 59.999999999
 
-                Case "RPM  >  Hertz"
+                    Case "RPM  >  Hertz"
 
-                    ' Example: 3000 RPM gives 50.000000001.
-                    Converted = A * 0.016666666667
+                        ' Example: 3000 RPM gives 50.000000001.
+                        Converted = A * 0.016666666667
 
-            End Select
+                    Case Else
 
-            txtResult.Text = Converted
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 64, "Error")
+                        Exit Sub
+
+                End Select
+
+                txtResult.Text = Converted
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 64, "Error")
+            End Try
 
         Else
             MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 64, "Error")

@@ -68,8 +68,8 @@ Public Class frmLength
         If IsNumeric(txtInput.Text) Then
             InputVal = CDbl(txtInput.Text)
             ' Each Case string must match the designer's list item text exactly, including the
-            ' double spaces around ">". If no unit is picked, or the text matches no Case, Answer
-            ' keeps its default of 0 and 0 is shown.
+            ' double spaces around ">". If no unit is picked, or the text matches no Case, the
+            ' error message is shown.
             Select Case cbxOrigUnit.Text
                 Case "Km  >  Mi"
                     ' Most factors are rounded to four places, so a round trip drifts. For
@@ -101,6 +101,9 @@ Public Class frmLength
                     Answer = InputVal * 1.0936
                 Case "Yards  >  Metres"
                     Answer = InputVal * 0.9144
+                Case Else
+                    MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Error")
+                    Exit Sub
             End Select
             txtResult.Text = Answer
         Else

@@ -58,22 +58,29 @@ Public Class frmPower
 
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
         If IsNumeric(txtInput.Text) Then
-            Dim DecimalArg As Decimal
-            DecimalArg = CDec(txtInput.Text)
+            Try
+                Dim DecimalArg As Decimal
+                DecimalArg = CDec(txtInput.Text)
 
-            Dim ret As Decimal
+                Dim ret As Decimal
 
-            Select Case (cbxOrigUnit.Text)
-                Case "Watt  >  Kilowatt"
-                    ret = DecimalArg * 0.001
-                Case "Kilowatt  >  Watt"
-                    ret = DecimalArg * 1000
-                Case "Horsepower  >  Kilowatt"
-                    ret = DecimalArg * 0.7457
-                Case "Kilowatt  >  Horsepower"
-                    ret = DecimalArg * 1.341
-            End Select
-            txtResult.Text = ret
+                Select Case (cbxOrigUnit.Text)
+                    Case "Watt  >  Kilowatt"
+                        ret = DecimalArg * 0.001
+                    Case "Kilowatt  >  Watt"
+                        ret = DecimalArg * 1000
+                    Case "Horsepower  >  Kilowatt"
+                        ret = DecimalArg * 0.7457
+                    Case "Kilowatt  >  Horsepower"
+                        ret = DecimalArg * 1.341
+                    Case Else
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+                        Exit Sub
+                End Select
+                txtResult.Text = ret
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+            End Try
         Else
             MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
         End If

@@ -73,41 +73,49 @@ Public Class frmPressure
         ' Empty input fails IsNumeric, so the message box is shown instead of a result.
         If IsNumeric(txtInput.Text) Then
 
-            input = txtInput.Text
+            Try
+                input = txtInput.Text
 
-            ' Each case must match the combo box item text exactly, double spaces included; with
-            ' no match, output keeps its default of 0 and 0 is shown.
-            Select Case cbxOrigUnit.Text
+                ' Each case must match the combo box item text exactly, double spaces included; with
+                ' no match, the error message is shown.
+                Select Case cbxOrigUnit.Text
 
-                ' Example: 2 psi gives 2 * 6894.75728 = 13789.51456 Pa.
-                Case "psi  >  Pascal"
-                    'psi to Pascal (N/m^2)
-                    output = input * 6894.75728
+                    ' Example: 2 psi gives 2 * 6894.75728 = 13789.51456 Pa.
+                    Case "psi  >  Pascal"
+                        'psi to Pascal (N/m^2)
+                        output = input * 6894.75728
 
-                Case "Pascal  >  psi"
-                    'Pascal (N/m^2) to psi
-                    output = input * 0.00014503773801
+                    Case "Pascal  >  psi"
+                        'Pascal (N/m^2) to psi
+                        output = input * 0.00014503773801
 
-                Case "Hectopascal  >  Pascal"
-                    'Hectopascal to Pascal (N/m^2)
-                    output = input * 100
+                    Case "Hectopascal  >  Pascal"
+                        'Hectopascal to Pascal (N/m^2)
+                        output = input * 100
 
-                Case "Pascal  >  Hectopascal"
-                    'Pascal (N/m^2) to Hectopascal
-                    output = input * 0.01
+                    Case "Pascal  >  Hectopascal"
+                        'Pascal (N/m^2) to Hectopascal
+                        output = input * 0.01
 
-                Case "Pascal  >  Bar"
-                    'Pascal (N/m^2) to Bar
-                    output = input * 0.00001
+                    Case "Pascal  >  Bar"
+                        'Pascal (N/m^2) to Bar
+                        output = input * 0.00001
 
-                Case "Bar  >  Pascal"
-                    'Bar to Pascal (N/m^2)
-                    output = input * 100000
+                    Case "Bar  >  Pascal"
+                        'Bar to Pascal (N/m^2)
+                        output = input * 100000
 
-            End Select
+                    Case Else
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+                        Exit Sub
 
-            ' Transfer copies this text back unchanged as the next input.
-            txtResult.Text = output
+                End Select
+
+                ' Transfer copies this text back unchanged as the next input.
+                txtResult.Text = output
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+            End Try
 
         Else
 

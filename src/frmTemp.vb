@@ -63,7 +63,7 @@ Public Class frmTemp
             ' The IsNumeric check above lets this implicit string conversion run without throwing.
             Input = Me.txtInput.Text
             ' The cases must match the combo box items character for character, including the
-            ' double spaces. Any other unit text matches no case and leaves Output at 0.
+            ' double spaces. Any other unit text matches no case and shows the error message.
             Select Case Me.cbxOrigUnit.Text
                 Case "Celsius  >  Fahrenheit"
                     ' In VB "/" always divides as Double, so 9 / 5 is 1.8. For example, 100 gives
@@ -72,6 +72,9 @@ Public Class frmTemp
                 Case "Fahrenheit  >  Celsius"
                     ' For example, 212 gives (180 * 5) / 9 = 100.
                     Output = ((Input - 32) * 5) / 9
+                Case Else
+                    MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+                    Exit Sub
             End Select
             Me.txtResult.Text = Output
 

@@ -65,23 +65,30 @@ Public Class frmTorque
         Dim resultVal As Decimal
 
         If IsNumeric(txtInput.Text) Then
-            ' Implicit string-to-Decimal conversion, reached only after IsNumeric has passed.
-            inputVal0 = txtInput.Text
-            ' Each Case must match a combo item exactly, double spaces included; any other text
-            ' falls through, leaving resultVal at 0, so 0 is shown.
-            Select Case cbxOrigUnit.Text
-                Case "N/m  >  P/ft"
-                    resultVal = inputVal0 * 0.73756214728
-                Case "P/ft  >  N/m"
-                    resultVal = inputVal0 * 1.355817952
-                Case "N/m  >  Kg/m"
-                    resultVal = inputVal0 * 0.1019716213
-                Case "Kg/m  >  N/m"
-                    ' Example: 2 Kg/m gives 2 * 9.80665 = 19.6133 N/m.
-                    resultVal = inputVal0 * 9.80665
-            End Select
-            ' The Decimal is turned into text here, and Transfer copies that text back as input.
-            txtResult.Text = resultVal
+            Try
+                ' Implicit string-to-Decimal conversion, reached only after IsNumeric has passed.
+                inputVal0 = txtInput.Text
+                ' Each Case must match a combo item exactly, double spaces included; any other text
+                ' falls through to the error message.
+                Select Case cbxOrigUnit.Text
+                    Case "N/m  >  P/ft"
+                        resultVal = inputVal0 * 0.73756214728
+                    Case "P/ft  >  N/m"
+                        resultVal = inputVal0 * 1.355817952
+                    Case "N/m  >  Kg/m"
+                        resultVal = inputVal0 * 0.1019716213
+                    Case "Kg/m  >  N/m"
+                        ' Example: 2 Kg/m gives 2 * 9.80665 = 19.6133 N/m.
+                        resultVal = inputVal0 * 9.80665
+                    Case Else
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", vbInformation, "Error")
+                        Exit Sub
+                End Select
+                ' The Decimal is turned into text here, and Transfer copies that text back as input.
+                txtResult.Text = resultVal
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", vbInformation, "Error")
+            End Try
         Else
             MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", vbInformation, "Error")
         End If

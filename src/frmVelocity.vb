@@ -59,8 +59,7 @@ Public Class frmVelocity
             origUnit = cbxOrigUnit.Text
 
             ' These strings must match the designer's combo items exactly, including the double
-            ' spaces around ">". Any other text matches no case, so results stays 0 and "0" is
-            ' shown.
+            ' spaces around ">". Any other text matches no case and shows the error message.
             Select Case origUnit
                 Case "Kph  >  Mph"
                     ' For example, 100 Kph gives 62.14 Mph.
@@ -75,6 +74,10 @@ Public Class frmVelocity
                     results = (origVal * 3.6)
                 Case "Kph  >  Metres/s"
                     results = (origVal * 0.2778)
+
+                Case Else
+                    MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
+                    Exit Sub
 
             End Select
             txtResult.Text = CType(results, String)

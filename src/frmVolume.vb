@@ -64,35 +64,42 @@ Public Class frmVolume
         ' The keypad does not block a second decimal point, so text such as "1.2.3" is rejected
         ' here before conversion.
         If IsNumeric(txtInput.Text) Then
-            ' The implicit conversion from text to Decimal relies on IsNumeric having passed.
-            dblnput = txtInput.Text
-            ' Each Case string must match a combo item in the designer character for character,
-            ' including the double spaces. An empty or unmatched selection leaves the result at
-            ' zero.
-            Select Case cbxOrigUnit.Text
-                Case "Cube-Inch  >  Cube-Cm"
-                    ' Example: 2 cubic inches gives 2 × 16.387064 = 32.774128 cubic centimetres.
-                    dblResult = (dblnput * 16.387064)
-                Case "Cube-Cm  >  Cube-Inch"
-                    dblResult = (dblnput * 0.061023744095)
-                Case "Cube-Foot  >  Cube-Mtr"
-                    dblResult = (dblnput * 0.028316846592)
-                Case "Cube-Mtr  >  Cube-Foot"
-                    dblResult = (dblnput * 35.314666721)
-                Case "Gallon (US)  >  Ltr"
-                    dblResult = (dblnput * 3.785411784)
-                Case "Ltr  >  Gallon (US)"
-                    dblResult = (dblnput * 0.26417205236)
-                Case "Ltr  >  Milli-Ltr"
-                    dblResult = (dblnput * 1000)
-                Case "Milli-Ltr  >  Ltr"
-                    dblResult = (dblnput * 0.001)
-                Case "Ltr  >  Ounce (US)"
-                    dblResult = (dblnput * 33.814022701)
-                Case "Ounce (US) >  Ltr"
-                    dblResult = (dblnput * 0.029573529563)
-            End Select
-            txtResult.Text = (dblResult)
+            Try
+                ' The implicit conversion from text to Decimal relies on IsNumeric having passed.
+                dblnput = txtInput.Text
+                ' Each Case string must match a combo item in the designer character for character,
+                ' including the double spaces. An empty or unmatched selection shows the error
+                ' message.
+                Select Case cbxOrigUnit.Text
+                    Case "Cube-Inch  >  Cube-Cm"
+                        ' Example: 2 cubic inches gives 2 × 16.387064 = 32.774128 cubic centimetres.
+                        dblResult = (dblnput * 16.387064)
+                    Case "Cube-Cm  >  Cube-Inch"
+                        dblResult = (dblnput * 0.061023744095)
+                    Case "Cube-Foot  >  Cube-Mtr"
+                        dblResult = (dblnput * 0.028316846592)
+                    Case "Cube-Mtr  >  Cube-Foot"
+                        dblResult = (dblnput * 35.314666721)
+                    Case "Gallon (US)  >  Ltr"
+                        dblResult = (dblnput * 3.785411784)
+                    Case "Ltr  >  Gallon (US)"
+                        dblResult = (dblnput * 0.26417205236)
+                    Case "Ltr  >  Milli-Ltr"
+                        dblResult = (dblnput * 1000)
+                    Case "Milli-Ltr  >  Ltr"
+                        dblResult = (dblnput * 0.001)
+                    Case "Ltr  >  Ounce (US)"
+                        dblResult = (dblnput * 33.814022701)
+                    Case "Ounce (US) >  Ltr"
+                        dblResult = (dblnput * 0.029573529563)
+                    Case Else
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 0 + 64, "Error")
+                        Exit Sub
+                End Select
+                txtResult.Text = (dblResult)
+            Catch ex As OverflowException
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 0 + 64, "Error")
+            End Try
         Else : MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 0 + 64, "Error")
         End If
     End Sub

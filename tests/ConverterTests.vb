@@ -67,10 +67,20 @@ Public Class ConverterTests
     End Sub
 
     <Theory, MemberData(NameOf(Converters))>
-    Public Sub NoUnitShowsZero(ByVal name As String)
+    Public Sub NoUnitShowsTheMessageAndNoResult(ByVal name As String)
         Using form As Form = Screen(name)
-            Assert.Null(Convert(form, "5", ""))
-            Assert.Equal("0", form.Controls("txtResult").Text)
+            Assert.Equal("Error", Convert(form, "5", "")?.Text)
+            Assert.Equal("", form.Controls("txtResult").Text)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("999999999999999999999999999999", "Hertz  >  K/Htz")>
+    <InlineData("9999999999999999999999999999", "K/Htz  >  Hertz")>
+    Public Sub NumberTooLargeForADecimalShowsTheMessage(ByVal keys As String, ByVal unit As String)
+        Using form As Form = Screen("frmFrequency")
+            Assert.Equal("Error", Convert(form, keys, unit)?.Text)
+            Assert.Equal("", form.Controls("txtResult").Text)
         End Using
     End Sub
 
@@ -102,9 +112,9 @@ Public Class ConverterTests
     <Theory, MemberData(NameOf(Converters))>
     Public Sub UseAsInputValueCopiesTheResultIntoTheInput(ByVal name As String)
         Using form As Form = Screen(name)
-            Convert(form, "5", "")
+            Convert(form, "5", CType(form.Controls("cbxOrigUnit"), ComboBox).Items(0).ToString())
             form.Controls("txtResult").ContextMenu.MenuItems(0).PerformClick()
-            Assert.Equal("0", form.Controls("txtInput").Text)
+            Assert.Equal(form.Controls("txtResult").Text, form.Controls("txtInput").Text)
         End Using
     End Sub
 

@@ -39,8 +39,11 @@ Module Ui
                                    End If
                                End Sub
         watch.Start()
-        action()
-        watch.Dispose()
+        Try
+            action()
+        Finally
+            watch.Dispose()
+        End Try
         Return opened
     End Function
 
