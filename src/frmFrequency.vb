@@ -121,8 +121,8 @@ Public Class frmFrequency
 
                     Case "Hertz  >  RPM"
 
-                        ' Example: 50 Hz gives 2999.99999995.
-                        Converted = A * 59.999999999
+                        ' Example: 50 Hz gives 3000.
+                        Converted = A * 60
 
                     Case "RPM  >  Hertz"
 
