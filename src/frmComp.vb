@@ -94,7 +94,7 @@ Public Class frmComp
         txtResult.Text = ""
     End Sub
 
-    Private Sub btnBack_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBack.Click
         'Used to clear the input data and close the form.
         txtInput.Text = ""
         cbxOrigUnit.Text = ""

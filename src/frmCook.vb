@@ -63,7 +63,7 @@ Public Class frmCook
         txtResult.Text = ""
     End Sub
 
-    Private Sub btnBack_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
         'Go back to main menu from Cook Form
         txtInput.Text = ""
         cbxOrigUnit.Text = ""

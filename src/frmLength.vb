@@ -53,14 +53,14 @@ Public Class frmLength
         txtInput.Text = "" : cbxOrigUnit.Text = "" : txtResult.Text = ""
     End Sub
 
-    Private Sub btnBack_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
         txtInput.Text = ""
         cbxOrigUnit.Text = ""
         Me.Close()
     End Sub
 
 
-    Private Sub btnEquals_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
+    Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
         Dim InputVal As Double
         Dim Answer As Double
         ' Empty input, or text with two decimal points from repeated taps, fails IsNumeric and

@@ -50,7 +50,7 @@ Public Class frmPower
         txtResult.Text = ""
     End Sub
 
-    Private Sub btnBack_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
         txtInput.Text = ""
         cbxOrigUnit.Text = ""
         Me.Close()

@@ -3,7 +3,7 @@ Public Class frmSplash
         Application.Run(My.Forms.frmSplash)
     End Sub
 
-    Private Sub tick_Timer(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSplash.Tick
+    Private Sub tmrSplash_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSplash.Tick
         My.Forms.frmHome.Show()
         ' Hide, not close; closing ends Application.Run.
         Me.Visible = False

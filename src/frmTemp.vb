@@ -47,7 +47,7 @@ Public Class frmTemp
         Me.txtResult.Text = ""
     End Sub
 
-    Private Sub btnBack_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
         Me.txtInput.Text = ""
         Me.cbxOrigUnit.Text = ""
         Me.Close()

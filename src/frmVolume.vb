@@ -52,7 +52,7 @@ Public Class frmVolume
 
     End Sub
 
-    Private Sub btnBack_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
         txtInput.Text = ""
         cbxOrigUnit.Text = ""
         Me.Close()
