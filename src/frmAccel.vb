@@ -59,25 +59,25 @@ Public Class frmAccel
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
         If IsNumeric(txtInput.Text) Then
             Try
-                Dim DecimalArg As Decimal
-                DecimalArg = CDec(txtInput.Text)
+                Dim inputValue As Decimal
+                inputValue = CDec(txtInput.Text)
 
-                Dim ret As Decimal
+                Dim result As Decimal
 
                 Select Case (cbxOrigUnit.Text)
                     Case "Metres/s2  >  Feet/s2"
-                        ret = DecimalArg * 3.2808
+                        result = inputValue * 3.2808
                     Case "Feet/s2  >  Metres/s2"
-                        ret = DecimalArg * 0.3048
+                        result = inputValue * 0.3048
                     Case "G-Force  >  Metres/s2"
-                        ret = DecimalArg * 9.80665
+                        result = inputValue * 9.80665
                     Case "Metres/s2  >  G-Force"
-                        ret = DecimalArg * 0.10197
+                        result = inputValue * 0.10197
                     Case Else
                         MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
                         Exit Sub
                 End Select
-                txtResult.Text = ret
+                txtResult.Text = result
             Catch ex As OverflowException
                 MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
             End Try

@@ -67,49 +67,49 @@ Public Class frmArea
 
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
 
-        Dim intOrig As Decimal
-        Dim intNew As Decimal
+        Dim decOrig As Decimal
+        Dim decNew As Decimal
 
         'Check is input is number
         If IsNumeric(txtInput.Text) = True Then
 
             Try
                 ' Set input as number
-                intOrig = txtInput.Text
+                decOrig = txtInput.Text
 
                 ' Each case string must match a list item from the designer exactly, double spaces
                 ' included. Text that matches no case shows the error message.
                 Select Case cbxOrigUnit.Text
                     Case "Acres  >  Hectares"
-                        intNew = intOrig * 0.4047
+                        decNew = decOrig * 0.4047
 
                     Case "Hectares  >  Acres"
-                        intNew = intOrig * 2.471
+                        decNew = decOrig * 2.471
 
                     Case "Sq/Inch  >  Sq/Cm"
-                        intNew = intOrig * 6.4516
+                        decNew = decOrig * 6.4516
 
                     Case "Sq/Cm  >  Sq/Inch"
-                        intNew = intOrig * 0.155
+                        decNew = decOrig * 0.155
 
                     Case "Sq/Feet  >  Sq/Metres"
-                        intNew = intOrig * 0.0929
+                        decNew = decOrig * 0.0929
 
                     Case "Sq/Metres  >  Sq/Feet"
-                        intNew = intOrig * 10.76391
+                        decNew = decOrig * 10.76391
 
                     Case "Sq/Metres  >  Sq/Cm"
-                        intNew = intOrig * 10000
+                        decNew = decOrig * 10000
 
                     Case "Sq/Cm  >  Sq/Metres"
-                        intNew = intOrig * 0.0001
+                        decNew = decOrig * 0.0001
 
                     Case "Sq/Ft  >  Acres"
-                        intNew = intOrig * 0.00002295684
+                        decNew = decOrig * 0.00002295684
 
                     Case "Acres  >  Sq/Ft"
                         ' For example, 2 acres gives 2 * 43560 = 87120 square feet.
-                        intNew = intOrig * 43560
+                        decNew = decOrig * 43560
 
                     Case Else
                         MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
@@ -117,7 +117,7 @@ Public Class frmArea
 
                 End Select
 
-                txtResult.Text = intNew
+                txtResult.Text = decNew
             Catch ex As OverflowException
                 MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
             End Try

@@ -104,14 +104,14 @@ Public Class frmComp
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
 
         'declare variables
-        Dim origUnit, result As Decimal
+        Dim origVal, result As Decimal
 
         ' Only the input is checked here. An empty input or one with two decimal points from the
         ' keypad fails this test and shows the message.
         If IsNumeric(txtInput.Text) Then
             Try
                 'parse the input text to decimal to allow for '.' signs
-                origUnit = (CDec(txtInput.Text))
+                origVal = (CDec(txtInput.Text))
 
                 'calculate and display
                 Select Case cbxOrigUnit.Text
@@ -122,50 +122,50 @@ Public Class frmComp
                         'if user selects - Bit > Byte from the drop-down list,
                         'multiply the input value by (1/8) and display result
 
-                        result = origUnit * 0.125
+                        result = origVal * 0.125
 
                     Case "Byte  >  Bit"
                         'if user selects - Byte > Bit from the drop-down list,
                         'multiply the input value by (8) and display result
 
-                        result = origUnit * CDec(8)
+                        result = origVal * CDec(8)
 
                     ' The units step by 1024, not 1000: 2048 bytes gives 2 Kb.
                     Case "Byte  >  Kb"
                         'if user selects - Byte > Kb from the drop-down list,
                         'multiply the input value by (1/1024) and display result
 
-                        result = origUnit * 0.0009765625
+                        result = origVal * 0.0009765625
 
                     Case "Kb  >  Byte"
                         'if user selects - Kb > Byte from the drop-down list,
                         'multiply the input value by (1024) and display result
 
-                        result = origUnit * CDec(1024)
+                        result = origVal * CDec(1024)
 
                     Case "Kb  >  Mb"
                         'if user selects - Kb > Mb from the drop-down list,
                         'multiply the input value by (1/1024) and display result
 
-                        result = origUnit * 0.0009765625
+                        result = origVal * 0.0009765625
 
                     Case "Mb  >  Kb"
                         'if user selects - Mb > Kb from the drop-down list,
                         'multiply the input value by (1024) and display result
 
-                        result = origUnit * CDec(1024)
+                        result = origVal * CDec(1024)
 
                     Case "Mb  >  Gb"
                         'if user selects - Mb > Gb from the drop-down list,
                         'multiply the input value by (1/1024) and display result
 
-                        result = origUnit * 0.0009765625
+                        result = origVal * 0.0009765625
 
                     Case "Gb  >  Mb"
                         'if user selects - Gb > Mb from the drop-down list,
                         'multiply the input value by (1024) and display result
 
-                        result = origUnit * CDec(1024)
+                        result = origVal * CDec(1024)
 
                     Case Else
                         MsgBox("Please ensure input value is a number and" & _

@@ -65,32 +65,32 @@ Public Class frmEnergy
         ' This check keeps CDec from throwing on empty or non-numeric input.
         If IsNumeric(txtInput.Text) Then
             Try
-                Dim DecimalArg As Decimal
-                DecimalArg = CDec(txtInput.Text)
+                Dim inputValue As Decimal
+                inputValue = CDec(txtInput.Text)
 
-                Dim ret As Decimal
+                Dim result As Decimal
 
                 ' Each case must match the list items in the designer character for character,
                 ' including the double spaces. With no match, such as an empty or typed-in unit, the
                 ' error message is shown.
                 Select Case (cbxOrigUnit.Text)
                     Case "Joule  >  Millijoule"
-                        ret = DecimalArg * 1000
+                        result = inputValue * 1000
                     Case "Millijoule  >  Joule"
                         ' For example, 2500 millijoules gives 2.5 joules.
-                        ret = DecimalArg * 0.001
+                        result = inputValue * 0.001
                     Case "Millijoule  >  Kilojoule"
-                        ret = DecimalArg * 0.000001
+                        result = inputValue * 0.000001
                     Case "Kilojoule  >  Millijoule"
                         ' For example, 1.5 kilojoules gives 1500000 millijoules.
-                        ret = DecimalArg * 1000000
+                        result = inputValue * 1000000
                     Case Else
                         MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
                         Exit Sub
 
 
                 End Select
-                txtResult.Text = ret
+                txtResult.Text = result
             Catch ex As OverflowException
                 MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
             End Try

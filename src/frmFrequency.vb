@@ -88,7 +88,7 @@ Public Class frmFrequency
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
 
 
-        Dim A As Decimal
+        Dim Original As Decimal
         Dim Converted As Decimal
 
         If IsNumeric(txtInput.Text) Then
@@ -96,7 +96,7 @@ Public Class frmFrequency
             Try
                 ' The IsNumeric check above guards this implicit String to Decimal conversion; a number
                 ' too large for a Decimal throws the OverflowException caught below.
-                A = txtInput.Text
+                Original = txtInput.Text
 
                 ' Matches the exact item text, double spaces included; when the text matches no case,
                 ' as after clearing, the error message is shown instead of a result.
@@ -105,29 +105,29 @@ Public Class frmFrequency
                     Case "Hertz  >  K/Htz"
 
                         ' Example: 2500 Hz gives 2.5 kHz.
-                        Converted = A * 0.001
+                        Converted = Original * 0.001
 
                     Case "K/Htz  >  Hertz"
 
-                        Converted = A * 1000
+                        Converted = Original * 1000
 
                     Case "K/Htz  >  M/Htz"
 
-                        Converted = A * 0.001
+                        Converted = Original * 0.001
 
                     Case "M/Htz  >  K/Htz"
 
-                        Converted = A * 1000
+                        Converted = Original * 1000
 
                     Case "Hertz  >  RPM"
 
                         ' Example: 50 Hz gives 3000.
-                        Converted = A * 60
+                        Converted = Original * 60
 
                     Case "RPM  >  Hertz"
 
                         ' Example: 3000 RPM gives 50.000000001.
-                        Converted = A * 0.016666666667
+                        Converted = Original * 0.016666666667
 
                     Case Else
 

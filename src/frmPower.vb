@@ -59,25 +59,25 @@ Public Class frmPower
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
         If IsNumeric(txtInput.Text) Then
             Try
-                Dim DecimalArg As Decimal
-                DecimalArg = CDec(txtInput.Text)
+                Dim inputValue As Decimal
+                inputValue = CDec(txtInput.Text)
 
-                Dim ret As Decimal
+                Dim result As Decimal
 
                 Select Case (cbxOrigUnit.Text)
                     Case "Watt  >  Kilowatt"
-                        ret = DecimalArg * 0.001
+                        result = inputValue * 0.001
                     Case "Kilowatt  >  Watt"
-                        ret = DecimalArg * 1000
+                        result = inputValue * 1000
                     Case "Horsepower  >  Kilowatt"
-                        ret = DecimalArg * 0.7457
+                        result = inputValue * 0.7457
                     Case "Kilowatt  >  Horsepower"
-                        ret = DecimalArg * 1.341
+                        result = inputValue * 1.341
                     Case Else
                         MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
                         Exit Sub
                 End Select
-                txtResult.Text = ret
+                txtResult.Text = result
             Catch ex As OverflowException
                 MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
             End Try

@@ -61,25 +61,25 @@ Public Class frmTorque
     End Sub
 
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
-        Dim inputVal0 As Decimal
+        Dim inputVal As Decimal
         Dim resultVal As Decimal
 
         If IsNumeric(txtInput.Text) Then
             Try
                 ' Implicit string-to-Decimal conversion, reached only after IsNumeric has passed.
-                inputVal0 = txtInput.Text
+                inputVal = txtInput.Text
                 ' Each Case must match a combo item exactly, double spaces included; any other text
                 ' falls through to the error message.
                 Select Case cbxOrigUnit.Text
                     Case "N/m  >  P/ft"
-                        resultVal = inputVal0 * 0.73756214728
+                        resultVal = inputVal * 0.73756214728
                     Case "P/ft  >  N/m"
-                        resultVal = inputVal0 * 1.355817952
+                        resultVal = inputVal * 1.355817952
                     Case "N/m  >  Kg/m"
-                        resultVal = inputVal0 * 0.1019716213
+                        resultVal = inputVal * 0.1019716213
                     Case "Kg/m  >  N/m"
                         ' Example: 2 Kg/m gives 2 * 9.80665 = 19.6133 N/m.
-                        resultVal = inputVal0 * 9.80665
+                        resultVal = inputVal * 9.80665
                     Case Else
                         MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", vbInformation, "Error")
                         Exit Sub

@@ -59,44 +59,44 @@ Public Class frmVolume
     End Sub
 
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
-        Dim dblnput As Decimal
-        Dim dblResult As Decimal
+        Dim decInput As Decimal
+        Dim decResult As Decimal
         ' The keypad does not block a second decimal point, so text such as "1.2.3" is rejected
         ' here before conversion.
         If IsNumeric(txtInput.Text) Then
             Try
                 ' The implicit conversion from text to Decimal relies on IsNumeric having passed.
-                dblnput = txtInput.Text
+                decInput = txtInput.Text
                 ' Each Case string must match a combo item in the designer character for character,
                 ' including the double spaces. An empty or unmatched selection shows the error
                 ' message.
                 Select Case cbxOrigUnit.Text
                     Case "Cube-Inch  >  Cube-Cm"
                         ' Example: 2 cubic inches gives 2 × 16.387064 = 32.774128 cubic centimetres.
-                        dblResult = (dblnput * 16.387064)
+                        decResult = (decInput * 16.387064)
                     Case "Cube-Cm  >  Cube-Inch"
-                        dblResult = (dblnput * 0.061023744095)
+                        decResult = (decInput * 0.061023744095)
                     Case "Cube-Foot  >  Cube-Mtr"
-                        dblResult = (dblnput * 0.028316846592)
+                        decResult = (decInput * 0.028316846592)
                     Case "Cube-Mtr  >  Cube-Foot"
-                        dblResult = (dblnput * 35.314666721)
+                        decResult = (decInput * 35.314666721)
                     Case "Gallon (US)  >  Ltr"
-                        dblResult = (dblnput * 3.785411784)
+                        decResult = (decInput * 3.785411784)
                     Case "Ltr  >  Gallon (US)"
-                        dblResult = (dblnput * 0.26417205236)
+                        decResult = (decInput * 0.26417205236)
                     Case "Ltr  >  Milli-Ltr"
-                        dblResult = (dblnput * 1000)
+                        decResult = (decInput * 1000)
                     Case "Milli-Ltr  >  Ltr"
-                        dblResult = (dblnput * 0.001)
+                        decResult = (decInput * 0.001)
                     Case "Ltr  >  Ounce (US)"
-                        dblResult = (dblnput * 33.814022701)
+                        decResult = (decInput * 33.814022701)
                     Case "Ounce (US) >  Ltr"
-                        dblResult = (dblnput * 0.029573529563)
+                        decResult = (decInput * 0.029573529563)
                     Case Else
                         MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 0 + 64, "Error")
                         Exit Sub
                 End Select
-                txtResult.Text = (dblResult)
+                txtResult.Text = (decResult)
             Catch ex As OverflowException
                 MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 0 + 64, "Error")
             End Try

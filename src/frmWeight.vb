@@ -59,29 +59,29 @@ Public Class frmWeight
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
         If IsNumeric(txtInput.Text) Then
             Try
-                Dim DecimalArg As Decimal
-                DecimalArg = CDec(txtInput.Text)
+                Dim inputValue As Decimal
+                inputValue = CDec(txtInput.Text)
 
-                Dim ret As Decimal
+                Dim result As Decimal
 
                 Select Case (cbxOrigUnit.Text)
                     Case "Kg  >  Pounds"
-                        ret = DecimalArg * 2.2046
+                        result = inputValue * 2.2046
                     Case "Pounds  >  Kg"
-                        ret = DecimalArg * 0.4536
+                        result = inputValue * 0.4536
                     Case "Grams  >  Ounces"
-                        ret = DecimalArg * 0.03527
+                        result = inputValue * 0.03527
                     Case "Ounces  >  Grams"
-                        ret = DecimalArg * 28.35
+                        result = inputValue * 28.35
                     Case "Stone  >  Kg"
-                        ret = DecimalArg * 6.3503
+                        result = inputValue * 6.3503
                     Case "Kg  >  Stone"
-                        ret = DecimalArg * 0.1575
+                        result = inputValue * 0.1575
                     Case Else
                         MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
                         Exit Sub
                 End Select
-                txtResult.Text = ret
+                txtResult.Text = result
             Catch ex As OverflowException
                 MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
             End Try
