@@ -111,7 +111,7 @@ Public Class frmComp
         If IsNumeric(txtInput.Text) Then
             Try
                 'parse the input text to decimal to allow for '.' signs
-                origVal = (CDec(txtInput.Text))
+                origVal = CDec(txtInput.Text)
 
                 'calculate and display
                 Select Case cbxOrigUnit.Text
@@ -128,7 +128,7 @@ Public Class frmComp
                         'if user selects - Byte > Bit from the drop-down list,
                         'multiply the input value by (8) and display result
 
-                        result = origVal * CDec(8)
+                        result = origVal * 8
 
                     ' The units step by 1024, not 1000: 2048 bytes gives 2 Kb.
                     Case "Byte  >  Kb"
@@ -141,7 +141,7 @@ Public Class frmComp
                         'if user selects - Kb > Byte from the drop-down list,
                         'multiply the input value by (1024) and display result
 
-                        result = origVal * CDec(1024)
+                        result = origVal * 1024
 
                     Case "Kb  >  Mb"
                         'if user selects - Kb > Mb from the drop-down list,
@@ -153,7 +153,7 @@ Public Class frmComp
                         'if user selects - Mb > Kb from the drop-down list,
                         'multiply the input value by (1024) and display result
 
-                        result = origVal * CDec(1024)
+                        result = origVal * 1024
 
                     Case "Mb  >  Gb"
                         'if user selects - Mb > Gb from the drop-down list,
@@ -165,7 +165,7 @@ Public Class frmComp
                         'if user selects - Gb > Mb from the drop-down list,
                         'multiply the input value by (1024) and display result
 
-                        result = origVal * CDec(1024)
+                        result = origVal * 1024
 
                     Case Else
                         MsgBox("Please ensure input value is a number and" & _

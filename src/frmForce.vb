@@ -1,57 +1,57 @@
 Public Class frmForce
 
     Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
-        txtInput.Text = CStr(txtInput.Text + "1")
+        txtInput.Text = txtInput.Text + "1"
 
     End Sub
 
     Private Sub btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.Click
-        txtInput.Text = CStr(txtInput.Text + "2")
+        txtInput.Text = txtInput.Text + "2"
 
     End Sub
 
     Private Sub btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3.Click
-        txtInput.Text = CStr(txtInput.Text + "3")
+        txtInput.Text = txtInput.Text + "3"
 
     End Sub
 
     Private Sub btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn4.Click
-        txtInput.Text = CStr(txtInput.Text + "4")
+        txtInput.Text = txtInput.Text + "4"
 
     End Sub
 
     Private Sub btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5.Click
-        txtInput.Text = CStr(txtInput.Text + "5")
+        txtInput.Text = txtInput.Text + "5"
 
     End Sub
 
     Private Sub btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn6.Click
-        txtInput.Text = CStr(txtInput.Text + "6")
+        txtInput.Text = txtInput.Text + "6"
 
     End Sub
 
     Private Sub btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn7.Click
-        txtInput.Text = CStr(txtInput.Text + "7")
+        txtInput.Text = txtInput.Text + "7"
 
     End Sub
 
     Private Sub btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn8.Click
-        txtInput.Text = CStr(txtInput.Text + "8")
+        txtInput.Text = txtInput.Text + "8"
 
     End Sub
 
     Private Sub btn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn9.Click
-        txtInput.Text = CStr(txtInput.Text + "9")
+        txtInput.Text = txtInput.Text + "9"
 
     End Sub
 
     Private Sub btn0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn0.Click
-        txtInput.Text = CStr(txtInput.Text + "0")
+        txtInput.Text = txtInput.Text + "0"
 
     End Sub
 
     Private Sub btnDecimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecimal.Click
-        txtInput.Text = CStr(txtInput.Text + ".")
+        txtInput.Text = txtInput.Text + "."
 
     End Sub
 
