@@ -170,7 +170,7 @@ Public Class frmComp
                     Case Else
                         MsgBox("Please ensure input value is a number and" & _
                                   " that only a unit option from the drop down" & _
-                                  " menu is selected", 64, "Error")
+                                  " menu is selected", MsgBoxStyle.Information, "Error")
                         Exit Sub
 
                 End Select
@@ -179,14 +179,14 @@ Public Class frmComp
             Catch ex As OverflowException
                 MsgBox("Please ensure input value is a number and" & _
                           " that only a unit option from the drop down" & _
-                          " menu is selected", 64, "Error")
+                          " menu is selected", MsgBoxStyle.Information, "Error")
             End Try
 
             Else
             'execute error message
             MsgBox("Please ensure input value is a number and" & _
                       " that only a unit option from the drop down" & _
-                      " menu is selected", 64, "Error")
+                      " menu is selected", MsgBoxStyle.Information, "Error")
         End If
 
     End Sub

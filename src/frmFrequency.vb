@@ -131,18 +131,18 @@ Public Class frmFrequency
 
                     Case Else
 
-                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 64, "Error")
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
                         Exit Sub
 
                 End Select
 
                 txtResult.Text = Converted
             Catch ex As OverflowException
-                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 64, "Error")
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
             End Try
 
         Else
-            MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 64, "Error")
+            MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.Information, "Error")
 
         End If
 

@@ -93,14 +93,14 @@ Public Class frmVolume
                     Case "Ounce (US) >  Ltr"
                         decResult = (decInput * 0.029573529563)
                     Case Else
-                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 0 + 64, "Error")
+                        MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Error")
                         Exit Sub
                 End Select
                 txtResult.Text = (decResult)
             Catch ex As OverflowException
-                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 0 + 64, "Error")
+                MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Error")
             End Try
-        Else : MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", 0 + 64, "Error")
+        Else : MsgBox("Please ensure input value is a number and that only a unit option from the drop down menu is selected", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Error")
         End If
     End Sub
 
