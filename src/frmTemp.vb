@@ -1,5 +1,4 @@
 Public Class frmTemp
-#Disable Warning BC42105 ' Function doesn't return a value on all code paths
     Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
         Me.txtInput.Text = Me.txtInput.Text & "1"
     End Sub
@@ -88,5 +87,4 @@ Public Class frmTemp
     Private Sub Transfer() Handles itemTransfer.Click
         Me.txtInput.Text = Me.txtResult.Text
     End Sub
-#Enable Warning BC42105 ' Function doesn't return a value on all code paths
 End Class
