@@ -192,8 +192,7 @@ Public Class frmComp
     End Sub
 
     ''' <summary>
-    ''' Reached from the context menu on txtResult. It copies the shown text, including a 0 left by
-    ''' an unmatched unit.
+    ''' Reached from the context menu on txtResult. It copies the shown text.
     ''' </summary>
     Private Sub Transfer() Handles itemTransfer.Click
         'This function is used to copy the result to the input text box for further calculation

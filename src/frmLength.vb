@@ -49,7 +49,7 @@ Public Class frmLength
 
     Private Sub btnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnC.Click
         ' This also clears the unit choice, so pressing Equals again without picking a unit shows
-        ' 0.
+        ' the error message.
         txtInput.Text = "" : cbxOrigUnit.Text = "" : txtResult.Text = ""
     End Sub
 

@@ -36,7 +36,7 @@ Public Class frmVelocity
     End Sub
     Private Sub btnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnC.Click
         txtInput.Text = ""
-        ' Clearing the unit text means a later Equals needs a new choice, or it shows 0.
+        ' Clearing the unit text means a later Equals needs a new choice, or it shows the error message.
         cbxOrigUnit.Text = ""
         txtResult.Text = ""
     End Sub
